@@ -1,0 +1,4 @@
+Partial Class RBill4ZaltaVan
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class
