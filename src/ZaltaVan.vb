@@ -92,7 +92,7 @@ Public Class ZaltaVan
                 BillDetails = BillDetails.Replace("%", "")
 
             Else
-                Throw New ApplicationException(Header & " - ssp_BillCopyDetail4Print")
+                Throw New ApplicationException(BillDetails & " - ssp_BillCopyDetail4Print")
             End If
 
 
@@ -105,7 +105,7 @@ Public Class ZaltaVan
                     xmlDoc4Store = New System.Xml.XmlDocument
                     xmlDoc4Store.LoadXml(xmlStore)
                 Else
-                    Throw New ApplicationException(Header & " - ssp_GetStoreDetails4PrintOut")
+                    Throw New ApplicationException(xmlStore & " - ssp_GetStoreDetails4PrintOut")
                 End If
             End If
 
