@@ -290,7 +290,7 @@ Public Class ZaltaVan
                 End Try
             End If
             Try
-                city = New Fennoren.Shopaid.Data4Sql.City("CityCode=" & Bdata.CACity, Me.Con)
+                city = New Fennoren.Shopaid.Data4Sql.City("CityCode=" & Bdata.DACity, Me.Con)
                 CityName2 = city.CityName
             Catch ex As Exception
                 CityName2 = ""
@@ -315,9 +315,9 @@ Public Class ZaltaVan
                 End If
 
                 Rb.CPerson.Text = Bdata.CARemarks
-                If (Bdata.CAMobile <> String.Empty) Then
+                If (Bdata.DAMobile <> String.Empty) Then
                     Rb.CTel.Text = Bdata.DAMobile
-                ElseIf (Bdata.CALandLine <> String.Empty) Then
+                ElseIf (Bdata.DALandLine <> String.Empty) Then
                     Rb.CTel.Text = Bdata.DALandLine
                 Else
                     Rb.CTel.Text = ""
