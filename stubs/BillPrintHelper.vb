@@ -9,15 +9,18 @@ Namespace Fennoren.Web.Util4BillPrint
     Public Class BillPrintHelper
         Private Const BillFilter As String = " WHERE StoreCode = @SCode AND BillDate = @BDate AND BillSeries = @BSeries AND BillNumber = @BNumber"
 
-        ''' <summary>The header of the bill that the Hashtable's SCode, BDate, BSeries and BNumber name.</summary>
-        Public Shared Function GetBillCopyHeader4Print(ByVal con As DbConnection, ByVal bill As Hashtable, ByVal copy As Integer) As String
+        ''' <summary>
+        ''' The header of the bill that the Hashtable's SCode, BDate, BSeries and BNumber name. The procedure's number
+        ''' n (ZaltaVan passes 2) changes nothing here.
+        ''' </summary>
+        Public Shared Function GetBillCopyHeader4Print(ByVal con As DbConnection, ByVal bill As Hashtable, ByVal n As Integer) As String
             Return If(BillXml(con, bill, "BillHeader", "SELECT BillAmount, CustomerCode, CustomerName, OrderSeries, OrderNumber, " & _
                 "OrderDate, LRNumber, DeliveryDate, Transport, AdditionalInformation, TransId, ROD, DiscountAmount FROM BillHeader" & BillFilter), _
                 "Bill " & bill("BSeries") & bill("BNumber") & " of store " & bill("SCode") & " not found")
         End Function
 
         ''' <summary>The lines of the bill that the Hashtable names, in line order.</summary>
-        Public Shared Function GetBillCopyDetail4Print(ByVal con As DbConnection, ByVal bill As Hashtable, ByVal copy As Integer) As String
+        Public Shared Function GetBillCopyDetail4Print(ByVal con As DbConnection, ByVal bill As Hashtable, ByVal n As Integer) As String
             Return If(BillXml(con, bill, "BillDetail", "SELECT ProductCode, ProductFullName, BatchDescription, Quantity, MRP, GrossAmount, " & _
                 "AmountWithOutProductDisc, Tax, TaxAmount FROM BillDetail" & BillFilter & " ORDER BY LineNumber"), _
                 "Bill " & bill("BSeries") & bill("BNumber") & " of store " & bill("SCode") & " has no lines")
