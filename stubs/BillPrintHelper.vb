@@ -16,14 +16,14 @@ Namespace Fennoren.Web.Util4BillPrint
         Public Shared Function GetBillCopyHeader4Print(ByVal con As DbConnection, ByVal bill As Hashtable, ByVal n As Integer) As String
             Return If(BillXml(con, bill, "BillHeader", "SELECT BillAmount, CustomerCode, CustomerName, OrderSeries, OrderNumber, " & _
                 "OrderDate, LRNumber, DeliveryDate, Transport, AdditionalInformation, TransId, ROD, DiscountAmount FROM BillHeader" & BillFilter), _
-                "Bill " & bill("BSeries") & bill("BNumber") & " of store " & bill("SCode") & " not found")
+                BillName(bill) & " not found")
         End Function
 
         ''' <summary>The lines of the bill that the Hashtable names, in line order.</summary>
         Public Shared Function GetBillCopyDetail4Print(ByVal con As DbConnection, ByVal bill As Hashtable, ByVal n As Integer) As String
             Return If(BillXml(con, bill, "BillDetail", "SELECT ProductCode, ProductFullName, BatchDescription, Quantity, MRP, GrossAmount, " & _
                 "AmountWithOutProductDisc, Tax, TaxAmount FROM BillDetail" & BillFilter & " ORDER BY LineNumber"), _
-                "Bill " & bill("BSeries") & bill("BNumber") & " of store " & bill("SCode") & " has no lines")
+                BillName(bill) & " has no lines")
         End Function
 
         ''' <summary>Runs the named procedure on a connection of its own; ssp_GetStoreDetails4PrintOut takes a store code.</summary>
@@ -39,6 +39,10 @@ Namespace Fennoren.Web.Util4BillPrint
                     Return If(ToXml(cmd, "StoreDetails", "Store"), "Store " & value & " not found")
                 End Using
             End Using
+        End Function
+
+        Private Shared Function BillName(ByVal bill As Hashtable) As String
+            Return "Bill " & bill("BSeries") & bill("BNumber") & " of store " & bill("SCode")
         End Function
 
         Private Shared Function BillXml(ByVal con As DbConnection, ByVal bill As Hashtable, ByVal element As String, ByVal sql As String) As String
