@@ -14,19 +14,15 @@ Public Class ZaltaVan
     Private Print_Type As String
     Private Print_FilePath As String
     Private Print_Mode As String
-    Private Print_ImagePath As String
 
 
     Private Con As Data.Common.DbConnection
-    Private Cmd As Data.Common.DbCommand
-    Private ParamTable As Hashtable
 
     ''' <summary>
     ''' Returns the filled RBill4ZaltaVan report as Object. Any failure is rethrown as
     ''' ApplicationException carrying the stage number, and the connection is closed either way.
     ''' </summary>
     Public Function CreatePrint() As Object
-        Dim adapter As Data.Common.DbDataAdapter = Nothing
         Dim Header As String
         Dim xmlDoc4Header As System.Xml.XmlDocument
         Dim xmlDoc4Store As System.Xml.XmlDocument = Nothing
@@ -40,12 +36,11 @@ Public Class ZaltaVan
         Dim i, PNo As UShort
         Dim precision4Trans, precision4Reports As String
         Dim vAdons As String
-        Dim xmlDoc As Xml.XmlDocument
         Dim Rb As RBill4ZaltaVan
         Dim OptionGroup As Fennoren.Shopaid.Data4Sql.OptionGroup
         Dim OptionParameter As Fennoren.Shopaid.Data4Sql.OptionParameter
         Dim NumberSeries As Fennoren.Shopaid.Data4Sql.NumberSeries
-        Dim tQuantity, TotalGross, TotalTax As Decimal
+        Dim TotalGross, TotalTax As Decimal
         Dim r As IO.StringReader
         Dim Bill As Hashtable
         Dim Hdata As Fennoren.Shopaid.Data4Sql.Store
@@ -86,7 +81,6 @@ Public Class ZaltaVan
 
             ''to remove the percentage symbol before parsing the XML
             If (BillDetails.Contains("<BillInfo>")) Then
-                xmlDoc = New Xml.XmlDocument
                 ' Replace drops every "%" in the details text, not only in tax rates, so any
                 ' other field containing "%" prints without it.
                 BillDetails = BillDetails.Replace("%", "")
@@ -211,7 +205,6 @@ Public Class ZaltaVan
             Else
                 tBillAmount = Format(Val(xmlNode4BillHeader.Attributes("BillAmount").Value), "FIXED")
             End If
-            tQuantity = dtProper.Rows.Count
             OptionGroup = New Fennoren.Shopaid.Data4Sql.OptionGroup("OptionGroupDescription = '" & "Bill" & "'", Me.Con)
             OptionParameter = New Fennoren.Shopaid.Data4Sql.OptionParameter("ParameterKey = '" & "BillFormat" & "'", Me.Con)
             ' Single quotes in the series are doubled so the value stays inside the quoted
@@ -443,12 +436,6 @@ Public Class ZaltaVan
         Finally
             If (Con Is Nothing = False) Then
                 Con.Close()
-            End If
-            If (Cmd Is Nothing = False) Then
-                Cmd.Dispose()
-            End If
-            If (adapter Is Nothing = False) Then
-                adapter.Dispose()
             End If
         End Try
     End Function
