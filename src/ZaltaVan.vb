@@ -163,15 +163,15 @@ Public Class ZaltaVan
                 ' rate come from that row. The sort on the Select result does not change which
                 ' row this is.
                 NewRow.Item(1) = dtProducts.Tables(0).Rows(k).Item("ProductFullName")
-                NewRow.Item(2) = Format((Val(tPQty)), "FIXED")
+                NewRow.Item(2) = Format(tPQty, "FIXED")
                 NewRow.Item(3) = Format(Val(dtProducts.Tables(0).Rows(k).Item("MRP")), "FIXED")
                 ' Column names and contents cross over here. GrossAmount gets the summed
                 ' GrossAmount values and TAXApplied gets the row's Tax rate text. TAX gets the
                 ' summed tax amount and AmountWithOutProductDisc gets the total including tax.
-                NewRow.Item(4) = Format(Val(tPMRP), "FIXED")
+                NewRow.Item(4) = Format(tPMRP, "FIXED")
                 NewRow.Item(5) = dtProducts.Tables(0).Rows(k).Item("Tax")
-                NewRow.Item(6) = Format(Val(TaxAmount), "FIXED")
-                NewRow.Item(7) = Format(Val(tPGross), "FIXED")
+                NewRow.Item(6) = Format(TaxAmount, "FIXED")
+                NewRow.Item(7) = Format(tPGross, "FIXED")
                 ' vAdons always ends with a comma at this point, so its length is at least 1
                 ' and Substring removes only that trailing comma.
                 NewRow.Item(8) = vAdons.Substring(0, vAdons.Length - 1)
@@ -409,20 +409,20 @@ Public Class ZaltaVan
             Rb.PTotal.DataBindings.Add("Text", dtProper, "Proper.AmountWithOutProductDisc", precision4Reports)
             ' An empty ROD or DiscountAmount prints as 0.00.
             If (xmlNode4BillHeader.Attributes("ROD").Value = String.Empty) Then
-                Rb.roundof.Text = Format(Val(0), "FIXED")
+                Rb.roundof.Text = Format(0, "FIXED")
             Else
                 Rb.roundof.Text = Format(Val(xmlNode4BillHeader.Attributes("ROD").Value), "FIXED")
             End If
             If (xmlNode4BillHeader.Attributes("DiscountAmount").Value = String.Empty) Then
-                Rb.lblDisAmt.Text = Format(Val(0), "FIXED")
+                Rb.lblDisAmt.Text = Format(0, "FIXED")
             Else
                 Rb.lblDisAmt.Text = Format(Val(xmlNode4BillHeader.Attributes("DiscountAmount").Value), "FIXED")
             End If
-            Rb.billAmt.Text = Format(Val(tBillAmount), "FIXED")
-            Rb.totAmount.Text = Format(Val(TotalMRP), "FIXED")
-            Rb.TotGross.Text = Format(Val(TotalGross), "FIXED")
-            Rb.TotQty.Text = Format(Val(TotalQty), "FIXED")
-            Rb.totTax.Text = Format(Val(TotalTax), "FIXED")
+            Rb.billAmt.Text = Format(tBillAmount, "FIXED")
+            Rb.totAmount.Text = Format(TotalMRP, "FIXED")
+            Rb.TotGross.Text = Format(TotalGross, "FIXED")
+            Rb.TotQty.Text = Format(TotalQty, "FIXED")
+            Rb.totTax.Text = Format(TotalTax, "FIXED")
             Rb.AmtWord.Text = UCase(Web.Help.Helper.AmountInWords(tBillAmount))
             Rb.VatTin.Text = Hdata.TINNumber
             Rb.CCSTNo.Text = Hdata.CSTNumber
