@@ -28,14 +28,14 @@ Public Class ZaltaVan
         Dim xmlDoc4Store As System.Xml.XmlDocument = Nothing
         Dim xmlNode4BillHeader As System.Xml.XmlNode
         Dim BillDetails As String
-        Dim dtProducts As Data.DataSet, dtProper As Data.DataTable
+        Dim dsProducts As Data.DataSet, dtProper As Data.DataTable
         Dim NewRow As Data.DataRow
-        Dim tProductFullName() As Data.DataRow
-        Dim TotalQty, TotalMRP, TaxAmount, tBillAmount, tPQty, tPMRP, tPGross As Decimal
-        Dim CityName2, Sname, CityName, StoreBrandName, StoreBrandName2 As String
-        Dim i, PNo As UShort
+        Dim tProductRows() As Data.DataRow
+        Dim TotalQty, TotalAmount, TaxAmount, tBillAmount, tPQty, tPGross, tPTotal As Decimal
+        Dim CityName2, InvoiceNumber, CityName, StoreBrandName, StoreBrandName2 As String
+        Dim stage, PNo As UShort
         Dim precision4Trans, precision4Reports As String
-        Dim vAdons As String
+        Dim BatchDescriptions As String
         Dim Rb As RBill4ZaltaVan
         Dim OptionGroup As Fennoren.Shopaid.Data4Sql.OptionGroup
         Dim OptionParameter As Fennoren.Shopaid.Data4Sql.OptionParameter
@@ -48,9 +48,9 @@ Public Class ZaltaVan
         Dim Bdata As Fennoren.Shopaid.Data4Sql.Customer
         Try
             Bill = New Hashtable
-            ' i records the stage reached: 1 before fetching, 2 once the bill XML is fetched,
-            ' 3 before store details. The catch appends it to the error message.
-            i = 1
+            ' stage records how far the print got: 1 before fetching, 2 once the bill XML is
+            ' fetched, 3 before store details. The catch appends it to the error message.
+            stage = 1
             Con = Helper.GetConnection()
             If (Con.State <> Data.ConnectionState.Open) Then
                 Con.Open()
@@ -62,12 +62,12 @@ Public Class ZaltaVan
 
             ' The invoice number is series and number joined without a separator, e.g. series
             ' "A" and number 125 give "A125".
-            Sname = Print_TransactionSeries & Print_TransactionNumber
+            InvoiceNumber = Print_TransactionSeries & Print_TransactionNumber
             Header = Web.Util4BillPrint.BillPrintHelper.GetBillCopyHeader4Print(Con, Bill, 2)
             BillDetails = Web.Util4BillPrint.BillPrintHelper.GetBillCopyDetail4Print(Con, Bill, 2)
-            i = 2
+            stage = 2
             TotalQty = 0
-            TotalMRP = 0
+            TotalAmount = 0
             TotalTax = 0
             TotalGross = 0
             ' The helper returns either bill XML or other text. Anything without <BillInfo> is
@@ -90,7 +90,7 @@ Public Class ZaltaVan
             End If
 
 
-            i = 3
+            stage = 3
             ' An Integer compared with Nothing is compared with 0, so store details are
             ' fetched only for a nonzero store code.
             If (StoreCode <> Nothing) Then
@@ -105,10 +105,10 @@ Public Class ZaltaVan
 
             xmlNode4BillHeader = xmlDoc4Header.DocumentElement.SelectSingleNode("//BillInfo/BillHeader")
             r = New IO.StringReader(BillDetails)
-            dtProducts = New Data.DataSet("Products")
+            dsProducts = New Data.DataSet("Products")
             ' ReadXml infers the schema, so every detail value arrives as text and is read
             ' through Val, which gives 0 for empty text.
-            dtProducts.ReadXml(r)
+            dsProducts.ReadXml(r)
             dtProper = New Data.DataTable("Proper")
             ' NewRow.Item below fills these columns by position, so this order must stay in
             ' step with indexes 0 to 8.
@@ -123,77 +123,75 @@ Public Class ZaltaVan
             dtProper.Columns.Add(New Data.DataColumn("BatchDescription", System.Type.GetType("System.String")))
             ' PNo is a UShort starting at 0, so output lines are numbered 1, 2, ... per
             ' product group. Past 65535 the increment overflows and throws.
-            For k As Integer = 0 To dtProducts.Tables(0).Rows.Count - 1
+            For k As Integer = 0 To dsProducts.Tables(0).Rows.Count - 1
                 NewRow = dtProper.NewRow
                 PNo += 1
                 NewRow.Item(0) = PNo
-                tProductFullName = dtProducts.Tables(0).Select("ProductCode=" & dtProducts.Tables(0).Rows(k).Item("ProductCode"), "BatchDescription ASC")
-                If (tProductFullName.Length > 1) Then
-                    For Each row In tProductFullName
+                tProductRows = dsProducts.Tables(0).Select("ProductCode=" & dsProducts.Tables(0).Rows(k).Item("ProductCode"), "BatchDescription ASC")
+                If (tProductRows.Length > 1) Then
+                    For Each row In tProductRows
                         ' Adding a string to Nothing yields the string, so the first pass
                         ' needs no initial value. Descriptions are upper-cased and
                         ' comma-joined.
-                        vAdons = vAdons + UCase(row("BatchDescription")) + ","
+                        BatchDescriptions = BatchDescriptions + UCase(row("BatchDescription")) + ","
                         tPQty = tPQty + Val(row("Quantity"))
                         TaxAmount = TaxAmount + Val(row("TaxAmount"))
-                        tPGross = tPGross + Val(row("AmountWithOutProductDisc"))
-                        tPMRP = tPMRP + Val(row("GrossAmount"))
+                        tPTotal = tPTotal + Val(row("AmountWithOutProductDisc"))
+                        tPGross = tPGross + Val(row("GrossAmount"))
                     Next
                     ' After a group is folded, k jumps to the group's last row and Next moves
                     ' past it. Example: three rows of one product starting at k = 4 set k to
                     ' 6, so the next pass starts at 7. This covers the whole group only when
                     ' rows sharing a ProductCode sit next to each other in the detail table.
-                    k += tProductFullName.Length - 1
+                    k += tProductRows.Length - 1
                 Else
-                    vAdons = vAdons + UCase(dtProducts.Tables(0).Rows(k).Item("BatchDescription")) + ","
-                    tPQty = Val(dtProducts.Tables(0).Rows(k).Item("Quantity"))
-                    TaxAmount = Val(dtProducts.Tables(0).Rows(k).Item("TaxAmount"))
-                    tPGross = Val(dtProducts.Tables(0).Rows(k).Item("AmountWithOutProductDisc"))
-                    ' tPMRP was reset to zero at the end of the previous pass, so adding here
+                    BatchDescriptions = BatchDescriptions + UCase(dsProducts.Tables(0).Rows(k).Item("BatchDescription")) + ","
+                    tPQty = Val(dsProducts.Tables(0).Rows(k).Item("Quantity"))
+                    TaxAmount = Val(dsProducts.Tables(0).Rows(k).Item("TaxAmount"))
+                    tPTotal = Val(dsProducts.Tables(0).Rows(k).Item("AmountWithOutProductDisc"))
+                    ' tPGross was reset to zero at the end of the previous pass, so adding here
                     ' gives the same result as assigning.
-                    tPMRP = tPMRP + Val(dtProducts.Tables(0).Rows(k).Item("GrossAmount"))
+                    tPGross = tPGross + Val(dsProducts.Tables(0).Rows(k).Item("GrossAmount"))
                 End If
                 ' The printed line total is the pre-discount amount plus tax. Example: rows
                 ' with Quantity 1 and 2, GrossAmount 50 and 100, AmountWithOutProductDisc 50
                 ' and 100 and TaxAmount 5 and 10 give Quantity 3, GrossAmount 150, TAX 15,
                 ' line total 165 and serial text "S1,S2".
-                tPGross += TaxAmount
+                tPTotal += TaxAmount
 
                 ' Row k is now the last row of its group in table order, so name, rate and tax
                 ' rate come from that row. The sort on the Select result does not change which
                 ' row this is.
-                NewRow.Item(1) = dtProducts.Tables(0).Rows(k).Item("ProductFullName")
+                NewRow.Item(1) = dsProducts.Tables(0).Rows(k).Item("ProductFullName")
                 NewRow.Item(2) = Format(tPQty, "FIXED")
-                NewRow.Item(3) = Format(Val(dtProducts.Tables(0).Rows(k).Item("MRP")), "FIXED")
+                NewRow.Item(3) = Format(Val(dsProducts.Tables(0).Rows(k).Item("MRP")), "FIXED")
                 ' Column names and contents cross over here. GrossAmount gets the summed
                 ' GrossAmount values and TAXApplied gets the row's Tax rate text. TAX gets the
                 ' summed tax amount and AmountWithOutProductDisc gets the total including tax.
-                NewRow.Item(4) = Format(tPMRP, "FIXED")
-                NewRow.Item(5) = dtProducts.Tables(0).Rows(k).Item("Tax")
+                NewRow.Item(4) = Format(tPGross, "FIXED")
+                NewRow.Item(5) = dsProducts.Tables(0).Rows(k).Item("Tax")
                 NewRow.Item(6) = Format(TaxAmount, "FIXED")
-                NewRow.Item(7) = Format(tPGross, "FIXED")
-                ' vAdons always ends with a comma at this point, so its length is at least 1
-                ' and Substring removes only that trailing comma.
-                NewRow.Item(8) = vAdons.Substring(0, vAdons.Length - 1)
+                NewRow.Item(7) = Format(tPTotal, "FIXED")
+                ' BatchDescriptions always ends with a comma at this point, so its length is at
+                ' least 1 and Substring removes only that trailing comma.
+                NewRow.Item(8) = BatchDescriptions.Substring(0, BatchDescriptions.Length - 1)
 
 
                 dtProper.Rows.Add(NewRow)
 
                 dtProper.AcceptChanges()
 
-                ' TotalMRP sums line totals including tax and TotalGross sums GrossAmount.
-                ' They feed totAmount and TotGross respectively.
                 TotalQty += tPQty
-                TotalMRP += tPGross
+                TotalAmount += tPTotal
                 TotalTax += TaxAmount
-                TotalGross += tPMRP
+                TotalGross += tPGross
                 ' Assigning Nothing to a Decimal sets it to zero, so these lines reset the
                 ' per-product sums before the next group.
                 tPQty = Nothing
-                tPMRP = Nothing
-                TaxAmount = Nothing
                 tPGross = Nothing
-                vAdons = ""
+                TaxAmount = Nothing
+                tPTotal = Nothing
+                BatchDescriptions = ""
             Next
 
 
@@ -389,7 +387,7 @@ Public Class ZaltaVan
                 Rb.cellTitle.Text = "Tax Return"
             End If
 
-            Rb.InvoiceNo.Text = Sname
+            Rb.InvoiceNo.Text = InvoiceNumber
             Rb.Dated.Text = Format(Print_TransactionDate, "dd-MMM-yyyy")
 
 
@@ -419,7 +417,7 @@ Public Class ZaltaVan
                 Rb.lblDisAmt.Text = Format(Val(xmlNode4BillHeader.Attributes("DiscountAmount").Value), "FIXED")
             End If
             Rb.billAmt.Text = Format(tBillAmount, "FIXED")
-            Rb.totAmount.Text = Format(TotalMRP, "FIXED")
+            Rb.totAmount.Text = Format(TotalAmount, "FIXED")
             Rb.TotGross.Text = Format(TotalGross, "FIXED")
             Rb.TotQty.Text = Format(TotalQty, "FIXED")
             Rb.totTax.Text = Format(TotalTax, "FIXED")
@@ -432,7 +430,7 @@ Public Class ZaltaVan
         Catch ex As Exception
             ' Only the message and stage number reach the caller. The original exception is
             ' not attached as an inner exception.
-            Throw New ApplicationException(ex.Message & " " & i)
+            Throw New ApplicationException(ex.Message & " " & stage)
         Finally
             If (Con Is Nothing = False) Then
                 Con.Close()
